@@ -1,0 +1,142 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
+        Me.Pomoc = New System.Windows.Forms.Button()
+        Me.Prekini = New System.Windows.Forms.Button()
+        Me.Nazad = New System.Windows.Forms.Button()
+        Me.Dalje = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
+        Me.SuspendLayout()
+        '
+        'Pomoc
+        '
+        Me.Pomoc.Location = New System.Drawing.Point(211, 261)
+        Me.Pomoc.Name = "Pomoc"
+        Me.Pomoc.Size = New System.Drawing.Size(75, 23)
+        Me.Pomoc.TabIndex = 7
+        Me.Pomoc.Text = "Pomoc"
+        Me.Pomoc.UseVisualStyleBackColor = True
+        '
+        'Prekini
+        '
+        Me.Prekini.Location = New System.Drawing.Point(292, 261)
+        Me.Prekini.Name = "Prekini"
+        Me.Prekini.Size = New System.Drawing.Size(75, 23)
+        Me.Prekini.TabIndex = 6
+        Me.Prekini.Text = "Prekini"
+        Me.Prekini.UseVisualStyleBackColor = True
+        '
+        'Nazad
+        '
+        Me.Nazad.Location = New System.Drawing.Point(373, 261)
+        Me.Nazad.Name = "Nazad"
+        Me.Nazad.Size = New System.Drawing.Size(75, 23)
+        Me.Nazad.TabIndex = 5
+        Me.Nazad.Text = "< Nazad"
+        Me.Nazad.UseVisualStyleBackColor = True
+        '
+        'Dalje
+        '
+        Me.Dalje.Location = New System.Drawing.Point(454, 261)
+        Me.Dalje.Name = "Dalje"
+        Me.Dalje.Size = New System.Drawing.Size(75, 23)
+        Me.Dalje.TabIndex = 4
+        Me.Dalje.Text = "Dalje >"
+        Me.Dalje.UseVisualStyleBackColor = True
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label1.Location = New System.Drawing.Point(207, 49)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(146, 24)
+        Me.Label1.TabIndex = 8
+        Me.Label1.Text = "Wizard za Setup"
+        '
+        'RadioButton1
+        '
+        Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.BackColor = System.Drawing.Color.Transparent
+        Me.RadioButton1.Checked = True
+        Me.RadioButton1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.RadioButton1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.RadioButton1.Location = New System.Drawing.Point(211, 130)
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Size = New System.Drawing.Size(113, 20)
+        Me.RadioButton1.TabIndex = 9
+        Me.RadioButton1.TabStop = True
+        Me.RadioButton1.Text = "Ekspres setap"
+        Me.RadioButton1.UseVisualStyleBackColor = False
+        '
+        'RadioButton2
+        '
+        Me.RadioButton2.AutoSize = True
+        Me.RadioButton2.BackColor = System.Drawing.Color.Transparent
+        Me.RadioButton2.Enabled = False
+        Me.RadioButton2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.RadioButton2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.RadioButton2.Location = New System.Drawing.Point(211, 153)
+        Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.Size = New System.Drawing.Size(194, 20)
+        Me.RadioButton2.TabIndex = 10
+        Me.RadioButton2.Text = "Custom setap (samo za Pro)"
+        Me.RadioButton2.UseVisualStyleBackColor = False
+        '
+        'Form2
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
+        Me.ClientSize = New System.Drawing.Size(541, 296)
+        Me.Controls.Add(Me.RadioButton2)
+        Me.Controls.Add(Me.RadioButton1)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Pomoc)
+        Me.Controls.Add(Me.Prekini)
+        Me.Controls.Add(Me.Nazad)
+        Me.Controls.Add(Me.Dalje)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.Name = "Form2"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Setap"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Pomoc As System.Windows.Forms.Button
+    Friend WithEvents Prekini As System.Windows.Forms.Button
+    Friend WithEvents Nazad As System.Windows.Forms.Button
+    Friend WithEvents Dalje As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+
+End Class
