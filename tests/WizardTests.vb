@@ -5,6 +5,9 @@ Public Class WizardTests
 
     Private ReadOnly Scratch As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly Desktop As String = Path.Combine(Scratch, "Desktop")
+    Private ReadOnly Installed As String = Path.Combine(Desktop, "Ninja.exe")
+    ' The payload's stand-in, built beside the tests under the name that page 3 copies.
+    Private ReadOnly Payload As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "3-foot-ninja.exe")
     Private ReadOnly StartFolder As String = Environment.CurrentDirectory
 
     ' Texts of the message boxes shown so far, each answered with Reply.
@@ -43,6 +46,16 @@ Public Class WizardTests
         Next
     End Sub
 
+    ' Runs the message loop until the condition holds; fails after ten seconds.
+    Private Shared Sub WaitFor(condition As Func(Of Boolean))
+        Dim limit = Date.Now.AddSeconds(10)
+        Do Until condition()
+            Assert.True(Date.Now < limit, "timed out")
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
     ' Runs the program's own start, and the steps inside its message loop once page 1 is up.
     Private Shared Sub RunProgram(steps As Action)
         Using once As New Timer With {.Interval = 100}
@@ -54,6 +67,12 @@ Public Class WizardTests
             My.MyApplication.Main(New String() {})
         End Using
     End Sub
+
+    ' The processes whose command line names the given folder.
+    Private Shared Function RunningFrom(folder As String) As List(Of Process)
+        Return Process.GetProcesses().Where(
+            Function(p) File.Exists("/proc/" & p.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains(folder)).ToList()
+    End Function
 
     <Fact>
     Public Sub StartShowsPageOneWithBackDisabled()
@@ -112,4 +131,63 @@ Public Class WizardTests
         Assert.True(page2.RadioButton1.Checked)
     End Sub
 
+    <Fact>
+    Public Sub AlreadyInstalledWarnsAndEndsBeforePageThree()
+        Directory.CreateDirectory(Desktop)
+        File.WriteAllText(Installed, "")
+        My.Forms.Form1.Show()
+        Click(My.Forms.Form1.Dalje)
+        Click(My.Forms.Form2.Dalje)
+        WaitFor(Function() Application.OpenForms.Count = 0)
+        Assert.Equal({"Vec je setapiran"}, Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub InstallCopiesThePayloadToTheDesktopThenShowsPageFour()
+        File.Copy(Payload, "3-foot-ninja.exe")
+        My.Forms.Form2.Show()
+        Click(My.Forms.Form2.Dalje)
+        Dim page3 = My.Forms.Form3
+        WaitFor(Function() My.Forms.Form4.Visible)
+        Assert.False(page3.Visible)
+        Assert.Equal(page3.ProgressBar1.Maximum, page3.ProgressBar1.Value)
+        Assert.Equal(File.ReadAllBytes(Payload), File.ReadAllBytes(Installed))
+        Assert.Empty(Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub MissingPayloadShowsTheErrorOnceAndEnds()
+        Dim page3 As Form3 = Nothing
+        RunProgram(Sub()
+                       Click(My.Forms.Form1.Dalje)
+                       Click(My.Forms.Form2.Dalje)
+                       page3 = My.Forms.Form3
+                   End Sub)
+        ' The program ends here; page 3 restarts its timer after closing, which would go on ticking
+        ' in this test process.
+        page3.Timer1.Stop()
+        Assert.Equal({"Nisi dobro raspakovo fajl"}, Boxes)
+        Assert.Empty(Application.OpenForms)
+    End Sub
+
+    <Fact>
+    Public Sub FinishStartsTheInstalledCopyOnlyWhenChecked()
+        Directory.CreateDirectory(Desktop)
+        File.Copy(Payload, Installed)
+        My.Forms.Form4.Show()
+        My.Forms.Form4.CheckBox1.Checked = True
+        Click(My.Forms.Form4.Zavrsi)
+        Dim started = RunningFrom(Desktop)
+        For Each program In started
+            program.Kill()
+            program.WaitForExit()
+        Next
+        Assert.Single(started)
+        Assert.Empty(Application.OpenForms)
+
+        My.Forms.Form4.Show()
+        Click(My.Forms.Form4.Zavrsi)
+        Assert.Empty(RunningFrom(Desktop))
+        Assert.Empty(Application.OpenForms)
+    End Sub
 End Class
