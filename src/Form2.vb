@@ -39,6 +39,11 @@ Public Class Form2
 
     End Sub
 
+    ' Page 1 is only hidden, and the wizard ends when it closes.
+    Private Sub Form2_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Form1.Close()
+    End Sub
+
     Private Sub Nazad_Click(sender As Object, e As EventArgs) Handles Nazad.Click
         ' Hidden, not closed, so the radio choice survives a return to this step.
         Me.Hide()

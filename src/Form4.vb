@@ -4,6 +4,11 @@ Public Class Form4
         MsgBox("Pomozi sebi, klikni 'Zavrsi'", MsgBoxStyle.Question)
     End Sub
 
+    ' Page 1 is only hidden, and the wizard ends when it closes.
+    Private Sub Form4_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Form1.Close()
+    End Sub
+
     Private Sub Zavrsi_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Zavrsi.Click
         If CheckBox1.Checked = True Then
             System.Diagnostics.Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "\" & "Ninja.exe")

@@ -129,6 +129,9 @@ Public Class WizardTests
         Click(My.Forms.Form1.Dalje)
         Assert.Same(page2, My.Forms.Form2)
         Assert.True(page2.RadioButton1.Checked)
+        ' Closing page 2 by its close box also closes the hidden page 1, which ends the program.
+        page2.Close()
+        Assert.Empty(Application.OpenForms)
     End Sub
 
     <Fact>
