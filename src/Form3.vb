@@ -50,6 +50,7 @@ Public Class Form3
         ' Increment clamps at the default Maximum of 100, reached on the 34th call (33 × 3 = 99).
         ProgressBar1.Increment(3)
         If ProgressBar1.Value = ProgressBar1.Maximum Then
+            Timer1.Stop()
             Form4.Show()
             Me.Hide()
         End If

@@ -156,6 +156,11 @@ Public Class WizardTests
         Assert.Equal(page3.ProgressBar1.Maximum, page3.ProgressBar1.Value)
         Assert.Equal(File.ReadAllBytes(Payload), File.ReadAllBytes(Installed))
         Assert.Empty(Boxes)
+        ' Page 4, once closed by its close box, stays closed.
+        My.Forms.Form4.Close()
+        Dim later = Date.Now.AddMilliseconds(500)
+        WaitFor(Function() Date.Now > later)
+        Assert.Empty(Application.OpenForms.OfType(Of Form4)())
     End Sub
 
     <Fact>
