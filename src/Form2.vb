@@ -12,7 +12,7 @@ Public Class Form2
     Private Sub Prekini_Click(sender As Object, e As EventArgs) Handles Prekini.Click
         Dim Odluka As MsgBoxResult
         ' DefaultButton2 makes No the answer when the user presses Enter.
-        Odluka = MsgBox("Stvarno zelite prekinut?", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Prekid")
+        Odluka = MsgBox("Stvarno zelite prekinut?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Prekid")
         If Odluka = MsgBoxResult.Yes Then
             Form1.Close()
             Form4.Close()

@@ -14,7 +14,7 @@ Public Class Form3
 
     Private Sub Prekini_Click(sender As Object, e As EventArgs) Handles Prekini.Click
         Dim Odluka As MsgBoxResult
-        Odluka = MsgBox("Stvarno zelite prekinut?", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Prekid")
+        Odluka = MsgBox("Stvarno zelite prekinut?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Prekid")
         If Odluka = MsgBoxResult.Yes Then
             Form1.Close()
             Form2.Close()
