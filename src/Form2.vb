@@ -40,7 +40,7 @@ Public Class Form2
     End Sub
 
     ' Page 1 is only hidden, and the wizard ends when it closes.
-    Private Sub Form2_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Form2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Form1.Close()
     End Sub
 

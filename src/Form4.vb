@@ -5,7 +5,7 @@ Public Class Form4
     End Sub
 
     ' Page 1 is only hidden, and the wizard ends when it closes.
-    Private Sub Form4_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Form4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Form1.Close()
     End Sub
 
