@@ -1,4 +1,4 @@
-Imports System.IO, System.Security.Permissions
+Imports System.IO
 
 Public Class Form3
     ''' <summary>
