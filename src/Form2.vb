@@ -26,8 +26,7 @@ Public Class Form2
         ' Must match the path Form3 copies to, since that copy does not overwrite an existing
         ' file.
         If (IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "\Ninja.exe")) Then
-            Dim MSG As String = "Vec je setapiran"
-            MsgBox(MSG, MsgBoxStyle.Exclamation, "Ne moze to tako")
+            MsgBox("Vec je setapiran", MsgBoxStyle.Exclamation, "Ne moze to tako")
             Form1.Close()
             Form4.Close()
             Form3.Close()

@@ -38,8 +38,7 @@ Public Class Form3
             My.Computer.FileSystem.CopyFile(fileName, Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & copy)
             copied = True
         ElseIf (File.Exists(fileName) = False) Then
-            Dim MSG As String = "Nisi dobro raspakovo fajl"
-            MsgBox(MSG, MsgBoxStyle.Critical, "Ponovo")
+            MsgBox("Nisi dobro raspakovo fajl", MsgBoxStyle.Critical, "Ponovo")
             Form1.Close()
             Form2.Close()
             Form4.Close()
