@@ -11,7 +11,7 @@ Public Class Form4
 
     Private Sub Zavrsi_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Zavrsi.Click
         If CheckBox1.Checked = True Then
-            System.Diagnostics.Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "\" & "Ninja.exe")
+            System.Diagnostics.Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "\Ninja.exe")
         End If
 
         If CheckBox2.Checked = True Then
